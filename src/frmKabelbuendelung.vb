@@ -61,11 +61,11 @@ Public Class frmKabelbuendelung
                     ' A missing key returns "", so CInt throws and the message box shows the
                     ' error. Keys must match those written in ToolStripButton3_Click.
                     cboBand.SelectedIndex = CInt(iniGet("Kabelbuendelung", "Band", "", .FileName))
-                    txtd.Text = iniGet("Kabelbuendelung", "d", "", .FileName)
                     ' This fires cboKabel_SelectedIndexChanged, and if the index changes, txtd is
-                    ' overwritten with the diameter of that list entry. That replaces the value
-                    ' loaded just above.
+                    ' overwritten with the diameter of that list entry, so the saved diameter is
+                    ' loaded after it.
                     cboKabel.SelectedIndex = CInt(iniGet("Kabelbuendelung", "Typ", "", .FileName))
+                    txtd.Text = iniGet("Kabelbuendelung", "d", "", .FileName)
 
                     optArt0.Checked = CBool(iniGet("Kabelbuendelung", "Art0", "", .FileName))
                     optArt1.Checked = CBool(iniGet("Kabelbuendelung", "Art1", "", .FileName))
@@ -227,7 +227,7 @@ Public Class frmKabelbuendelung
         lb = TrackBar1.Value
 
         If optArt0.Checked = True Then nL = ((ip * ip) * lb / 70 / d / b + 1) * 0.866
-        If optArt1.Checked = True Then nL = (ip * ip) * lb / 70 / d / b + 1
+        If optArt1.Checked = True Or optArt2.Checked = True Then nL = (ip * ip) * lb / 70 / d / b + 1
         ' Int(x + 1) always lands one above the whole part of x, so 3.2 and 3.0 both give 4
         ' layers.
         nL = Int(nL + 1)
@@ -288,7 +288,7 @@ Public Class frmKabelbuendelung
             ' Continuing the same example with the 25 mm tape: (3969 * 56.3 / 70 / 35.6 / 25 + 1)
             ' * 0.866 = 3.97, which the next line turns into 4 layers.
             If optArt0.Checked = True Then nLmax = ((ip * ip) * lz / 70 / d / b + 1) * 0.866
-            If optArt1.Checked = True Then nLmax = (ip * ip) * lz / 70 / d / b + 1
+            If optArt1.Checked = True Or optArt2.Checked = True Then nLmax = (ip * ip) * lz / 70 / d / b + 1
             nLmax = Int(nLmax + 1)
 
             lbllz.Text = "Einspannlänge " + FormatNumber(lz, 0) + " cm"
@@ -376,6 +376,7 @@ Public Class frmKabelbuendelung
         Dim Text As String = ""
         If optArt0.Checked = True Then Text = "3-pol. Kurzschluss red. Kraftwirkung"
         If optArt1.Checked = True Then Text = "2-pol. Kurzschluss max. Kraftwirkung"
+        If optArt2.Checked = True Then Text = "2-pol. Kurzschluss max. Kraftw. 1-Ph.-Wechselstrom"
 
         str3 = txtProjekt.Text + vbNewLine + _
                FormatNumber(ip, 2) + " kA" + vbNewLine + _

@@ -150,7 +150,7 @@ Public Class frmKurzschluss
                                    "6.300", "12.500"}
         With cboSr
             Dim x As Integer
-            For x = 0 To 11
+            For x = 0 To 12
                 .Items.Add(strTrSr(x))
             Next x
             ' Index 9 is 1.600 MVA.
@@ -610,7 +610,7 @@ Public Class frmKurzschluss
         
         ' When uR is 0, the resistance is taken as 0.1 X, the same split used for the grid feed.
         If uR = 0 Then
-            X1 = UBem ^ 2 * uk * 0.995 / (SnT * 100)
+            X1 = UBem ^ 2 * uk * 0.995 * 1000 / (SnT * 100)
             R1 = X1 * 0.1
         Else
             ' Math.Sqrt returns NaN if uR is greater than uk. With the defaults (0.4 kV, uk 6 %,
@@ -665,7 +665,7 @@ Public Class frmKurzschluss
                 cboKabel.SelectedIndex = 24
             End With
         Else
-            MessageBox.Show("Die TrafoDatei konnte im Anwenderverzeichnis" _
+            MessageBox.Show("Die KabelDatei konnte im Anwenderverzeichnis" _
                    & vbCrLf & "nicht gefunden werden!", "Hinweis ...", _
                        MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If

@@ -1,0 +1,96 @@
+Imports System.IO
+
+Public Class KurzschlussTests
+    Private Shared Function Oeffnen() As frmKurzschluss
+        Hauptfenster().ToolStripButton7.PerformClick()
+        Return clsInitStart.fKurzschluss
+    End Function
+
+    <Fact>
+    Public Sub Strahlennetz_NetzTrafoKabelMotorGenerator_FuegenIhreWerteHinzu()
+        Run(Sub()
+                Dim f As frmKurzschluss = Oeffnen()
+                Assert.Same(Hauptfenster(), f.MdiParent)
+                Assert.False(f.btnOKTrafo.Enabled)
+                Assert.False(f.btnOKKabel.Enabled)
+                Klicke(f.btnOKNetz)
+                Assert.Contains("437.8000 mOhm", Zeile(f.lstErgeb, "XSum:"))
+                Assert.Contains("14.43 kA", Zeile(f.lstErgeb, "I""k:"))
+                Assert.True(f.btnOKTrafo.Enabled)
+                Klicke(f.btnOKTrafo)
+                Assert.Contains("6.6061 mOhm", Zeile(f.lstErgeb, "XSum:"))
+                Assert.Contains("36.18 kA", Zeile(f.lstErgeb, "I""k:"))
+                Klicke(f.btnOKKabel)
+                Assert.Contains("NYY-J 4x95 SE", Zeile(f.lstErgeb, "Typ:"))
+                Assert.Contains("14.8061 mOhm", Zeile(f.lstErgeb, "XSum:"))
+                Klicke(f.btnOKMotor)
+                Assert.Contains("14.1513 mOhm", Zeile(f.lstErgeb, "XSum:"))
+                Klicke(f.btnOKGeno)
+                Assert.Contains("0.7858 mOhm", Zeile(f.lstErgeb, "XSum:"))
+                Assert.Contains("0.0580 mOhm", Zeile(f.lstErgeb, "RSum:"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Trafo_OhneUR_RechnetInMilliOhm()
+        Run(Sub()
+                Dim f As frmKurzschluss = Oeffnen()
+                Klicke(f.btnOKNetz)
+                f.cbour.Text = ""
+                Klicke(f.btnOKTrafo)
+                Assert.Contains("6.6705 mOhm", Zeile(f.lstErgeb, "XSum:"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Eingaben_NetzUndTrafoWerteFolgenEinander_AlleTrafoleistungenAngeboten()
+        Run(Sub()
+                Dim f As frmKurzschluss = Oeffnen()
+                f.cboSkQ.SelectedIndex = 8
+                Assert.Equal("28.87", f.cboIkQ.Text)
+                f.cboUnQ.SelectedIndex = 8
+                Assert.Equal("1,000.00", f.cboSkQ.Text)
+                Assert.Equal("1,1", f.cbocNetz.Text)
+                Klicke(f.btnOKNetz)
+                Assert.Contains("S""kQ: 1,000.00 MVA", Zeile(f.lstErgeb, "S""kQ:"))
+                f.cbour.SelectedIndex = 50
+                Assert.Equal("24.00", f.txtPk.Text)
+                f.txtPk.Text = "8"
+                Assert.Equal("0.50", f.cbour.Text)
+                Assert.Contains("12.500", f.cboSr.Items.Cast(Of String)())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SpeichernOeffnenDrucken_ListeKommtZurueck_DruckseitenAusDerListe()
+        Run(Sub()
+                Dim f As frmKurzschluss = Oeffnen()
+                Klicke(f.btnOKNetz)
+                Klicke(f.btnOKTrafo)
+                Assert.Equal(1, clsPrint.pubbytDruckSeiten)
+                Klicke(f.btnOKKabel)
+                Assert.Equal(2, clsPrint.pubbytDruckSeiten)
+                Dim Zeilen = f.lstErgeb.Items.Cast(Of String)().ToArray()
+                Dim Datei As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString & ".dat")
+                DateiWaehlen(f.SaveFileDialog1, Datei)
+                f.ToolStripButton3.PerformClick()
+                Assert.Equal(Zeilen, File.ReadAllLines(Datei))
+                f.lstErgeb.Items.Clear()
+                DateiWaehlen(f.OpenFileDialog1, Datei)
+                f.ToolStripButton2.PerformClick()
+                Assert.Equal(Zeilen, f.lstErgeb.Items.Cast(Of String)().ToArray())
+                Assert.Equal(5, f.TabControl.SelectedIndex)
+                File.Delete(Datei)
+
+                f.ToolStripButton4.PerformClick()
+                Dim fPrint As frmPrint = clsInitStart.fPrint
+                Assert.True(fPrint.Visible)
+                Dim Seite1 As String = fPrint.Seitentext(1)
+                Assert.StartsWith("ElAss" & vbCrLf & "Kurzschluss in Strahlennetzen", Seite1)
+                Assert.Contains("Programm ist nicht registriert!", Seite1)
+                Assert.Contains(Zeilen(0), Seite1)
+                Assert.DoesNotContain(Zeilen(36), Seite1)
+                Assert.Contains(Zeilen(36), fPrint.Seitentext(2))
+            End Sub)
+    End Sub
+End Class
