@@ -13,6 +13,9 @@ Public Class frmMain
     ''' </summary>
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Call CheckKey()
+        ' Mono raises no MdiChildActivate when the last child closes; a child leaving the MDI client
+        ' runs the same handler, so the toolbar and the menu entries come back.
+        AddHandler Controls.OfType(Of MdiClient)().First().ControlRemoved, AddressOf frm_main_MdiChildActivate
         ' These setting names must match the ones written in FormClosing, including the spelling
         ' of frmMainHight.
         Me.Left = My.Settings.frmMainLeft

@@ -14,15 +14,6 @@ Friend Module Ui
     Private ReadOnly Faden As Thread = StarteFaden()
 
     Private Function StarteFaden() As Thread
-        ' The forms read Kabel.txt and Trafo.txt from Application.StartupPath, which under dotnet test
-        ' is the test host's folder: the files are put there for the run and taken away after it.
-        For Each Name As String In {"Kabel.txt", "Trafo.txt"}
-            Dim Ziel As String = IO.Path.Combine(Application.StartupPath, Name)
-            If Not IO.File.Exists(Ziel) Then
-                IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Name), Ziel)
-                AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() IO.File.Delete(Ziel)
-            End If
-        Next
         Dim t As New Thread(Sub()
                                 For Each Auftrag As Action In Auftraege.GetConsumingEnumerable()
                                     Auftrag()
@@ -39,6 +30,13 @@ Friend Module Ui
     ''' <summary>Runs the test on the UI thread and closes the forms it left open.</summary>
     Friend Sub Run(ByVal Test As Action)
         Dim Fehler As Exception = Nothing
+        ' The forms read Kabel.txt and Trafo.txt from Application.StartupPath, which under dotnet test
+        ' is the test host's folder: the files are put there for the test and taken away after it.
+        Dim Dateien() As String = {"Kabel.txt", "Trafo.txt"}.Select(Function(n) IO.Path.Combine(Application.StartupPath, n)).
+            Where(Function(d) Not IO.File.Exists(d)).ToArray()
+        For Each d As String In Dateien
+            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, IO.Path.GetFileName(d)), d)
+        Next
         Using Fertig As New ManualResetEventSlim
             Auftraege.Add(Sub()
                               Try
@@ -51,6 +49,7 @@ Friend Module Ui
                                   Next
                                   If clsInitStart.fPrint IsNot Nothing Then clsInitStart.fPrint.Close()
                                   Application.DoEvents()
+                                  Array.ForEach(Dateien, AddressOf IO.File.Delete)
                                   Fertig.Set()
                               End Try
                           End Sub)
@@ -91,15 +90,17 @@ Friend Module Ui
         Return Function() Titel
     End Function
 
-    ''' <summary>Enters Pfad in the next open or save dialog of Dialog and confirms it.</summary>
+    ''' <summary>Enters Pfad in the next open or save dialog of Dialog and confirms it until it closes.</summary>
     Friend Sub DateiWaehlen(ByVal Dialog As FileDialog, ByVal Pfad As String)
         Dim Feld = Function(Name As String) GetType(FileDialog).GetField(Name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Dialog)
+        Dim Bestaetigt As Boolean = False
         Beantworte(Function()
                        Dim Fenster As Form = Feld("form")
-                       If Fenster Is Nothing OrElse Not Fenster.Visible Then Return False
+                       If Fenster Is Nothing OrElse Not Fenster.Visible Then Return Bestaetigt
                        CType(Feld("fileNameComboBox"), ComboBox).Text = Pfad
                        CType(Feld("openSaveButton"), Button).PerformClick()
-                       Return True
+                       Bestaetigt = True
+                       Return False
                    End Function)
     End Sub
 
