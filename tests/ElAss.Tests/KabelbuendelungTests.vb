@@ -68,9 +68,7 @@ Public Class KabelbuendelungTests
                 f.cboKabel.SelectedIndex = 170
                 f.txtd.Text = "41.5"
                 Assert.True(f.ToolStripButton3.Visible)
-                DateiWaehlen(f.SaveFileDialog1, Datei)
-                f.ToolStripButton3.PerformClick()
-                Assert.Equal(Datei, f.SaveFileDialog1.FileName)
+                DateiWaehlen(f.ToolStripButton3, f.SaveFileDialog1, Datei)
                 Assert.Equal("41.5", iniGet("Kabelbuendelung", "d", "", Datei))
 
                 f.txtProjekt.Text = ""
@@ -78,8 +76,7 @@ Public Class KabelbuendelungTests
                 f.cboBand.SelectedIndex = 1
                 f.cboKabel.SelectedIndex = 180
                 f.optArt0.Checked = True
-                DateiWaehlen(f.OpenFileDialog1, Datei)
-                f.ToolStripButton2.PerformClick()
+                DateiWaehlen(f.ToolStripButton2, f.OpenFileDialog1, Datei)
                 Assert.Equal("Schaltanlage 7", f.txtProjekt.Text)
                 Assert.Equal("50", f.txtip.Text)
                 Assert.Equal(2, f.cboBand.SelectedIndex)

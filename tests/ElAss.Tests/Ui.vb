@@ -30,16 +30,17 @@ Friend Module Ui
     ''' <summary>Runs the test on the UI thread and closes the forms it left open.</summary>
     Friend Sub Run(ByVal Test As Action)
         Dim Fehler As Exception = Nothing
-        ' The forms read Kabel.txt and Trafo.txt from Application.StartupPath, which under dotnet test
-        ' is the test host's folder: the files are put there for the test and taken away after it.
-        Dim Dateien() As String = {"Kabel.txt", "Trafo.txt"}.Select(Function(n) IO.Path.Combine(Application.StartupPath, n)).
-            Where(Function(d) Not IO.File.Exists(d)).ToArray()
-        For Each d As String In Dateien
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, IO.Path.GetFileName(d)), d)
-        Next
         Using Fertig As New ManualResetEventSlim
             Auftraege.Add(Sub()
+                              ' The forms read Kabel.txt and Trafo.txt from Application.StartupPath, which
+                              ' under dotnet test is the test host's folder: the files are put there for
+                              ' the test and taken away after it.
+                              Dim Dateien() As String = {"Kabel.txt", "Trafo.txt"}.Select(Function(n) IO.Path.Combine(Application.StartupPath, n)).
+                                  Where(Function(d) Not IO.File.Exists(d)).ToArray()
                               Try
+                                  For Each d As String In Dateien
+                                      IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, IO.Path.GetFileName(d)), d)
+                                  Next
                                   Test()
                               Catch ex As Exception
                                   Fehler = ex
@@ -53,7 +54,9 @@ Friend Module Ui
                                   Fertig.Set()
                               End Try
                           End Sub)
-            Fertig.Wait()
+            If Not Fertig.Wait(TimeSpan.FromSeconds(30)) Then
+                Throw New TimeoutException("Der Test blieb stehen.")
+            End If
         End Using
         If Fehler IsNot Nothing Then ExceptionDispatchInfo.Capture(Fehler).Throw()
     End Sub
@@ -90,18 +93,28 @@ Friend Module Ui
         Return Function() Titel
     End Function
 
-    ''' <summary>Enters Pfad in the next open or save dialog of Dialog and confirms it until it closes.</summary>
-    Friend Sub DateiWaehlen(ByVal Dialog As FileDialog, ByVal Pfad As String)
+    ''' <summary>
+    ''' Clicks Knopf and answers the open or save dialog that it shows with Pfad. Mono's dialog at
+    ''' times closes at once without an answer, so the click is repeated until the dialog took it.
+    ''' </summary>
+    Friend Sub DateiWaehlen(ByVal Knopf As ToolStripButton, ByVal Dialog As FileDialog, ByVal Pfad As String)
         Dim Feld = Function(Name As String) GetType(FileDialog).GetField(Name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Dialog)
-        Dim Bestaetigt As Boolean = False
-        Beantworte(Function()
-                       Dim Fenster As Form = Feld("form")
-                       If Fenster Is Nothing OrElse Not Fenster.Visible Then Return Bestaetigt
-                       CType(Feld("fileNameComboBox"), ComboBox).Text = Pfad
-                       CType(Feld("openSaveButton"), Button).PerformClick()
-                       Bestaetigt = True
-                       Return False
-                   End Function)
+        Dim Fenster As Form = Feld("form")
+        Dim Ticks As Integer = 0
+        Using t As New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   Ticks = If(Fenster.Visible, Ticks + 1, 0)
+                                   If Ticks < 3 Then Exit Sub
+                                   Ticks = 0
+                                   CType(Feld("fileNameComboBox"), ComboBox).Text = Pfad
+                                   CType(Feld("openSaveButton"), Button).PerformClick()
+                               End Sub
+            t.Start()
+            For Versuch As Integer = 1 To 3
+                Knopf.PerformClick()
+                If Dialog.FileName = Pfad Then Exit For
+            Next
+        End Using
     End Sub
 
     ''' <summary>Clicks the button as a user does: its tab page is brought to the front first.</summary>
