@@ -99,7 +99,7 @@ Public Class frmMain
     ''' </summary>
     Private Sub RegistrationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegistrationToolStripMenuItem.Click
         If clsInitStart.fLogin Is Nothing OrElse clsInitStart.fLogin.IsDisposed Then
-            clsInitStart.fLogin = New frmLogin
+            clsInitStart.fLogin = New frmLogin With {.MdiParent = Me}
         End If
         clsInitStart.fLogin.Show()
     End Sub
@@ -109,32 +109,32 @@ Public Class frmMain
     ''' </summary>
     Private Sub KompensationInDrehstromsystemenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KompensationInDrehstromsystemenToolStripMenuItem.Click
         If clsInitStart.fKompensation Is Nothing OrElse clsInitStart.fKompensation.IsDisposed Then
-            clsInitStart.fKompensation = New frmKompensation
+            clsInitStart.fKompensation = New frmKompensation With {.MdiParent = Me}
         End If
         clsInitStart.fKompensation.Show()
     End Sub
     Private Sub KurzschlussfesteBündelungVonXLPEIsoliertenEinleitermittelspannungskabelnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KurzschlussfesteBündelungVonXLPEIsoliertenEinleitermittelspannungskabelnToolStripMenuItem.Click
         If clsInitStart.fKabelbuendelung Is Nothing OrElse clsInitStart.fKabelbuendelung.IsDisposed Then
-            clsInitStart.fKabelbuendelung = New frmKabelbuendelung
+            clsInitStart.fKabelbuendelung = New frmKabelbuendelung With {.MdiParent = Me}
         End If
         clsInitStart.fKabelbuendelung.Show()
     End Sub
     Private Sub MechanischeKurzschlussfestigkeitNachVDE0103ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MechanischeKurzschlussfestigkeitNachVDE0103ToolStripMenuItem.Click
         If clsInitStart.fMechKurz Is Nothing OrElse clsInitStart.fMechKurz.IsDisposed Then
-            clsInitStart.fMechKurz = New frmMechKurz
+            clsInitStart.fMechKurz = New frmMechKurz With {.MdiParent = Me}
         End If
         clsInitStart.fMechKurz.Show()
     End Sub
     Private Sub ThermischeKurzschlussfestigkeitNachVDE0103ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThermischeKurzschlussfestigkeitNachVDE0103ToolStripMenuItem.Click
         If clsInitStart.fThermKurz Is Nothing OrElse clsInitStart.fThermKurz.IsDisposed Then
-            clsInitStart.fThermKurz = New frmThermKurz
+            clsInitStart.fThermKurz = New frmThermKurz With {.MdiParent = Me}
         End If
         clsInitStart.fThermKurz.Show()
     End Sub
 
     Private Sub KurzschlussInStrahlennetzenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KurzschlussInStrahlennetzenToolStripMenuItem.Click
         If clsInitStart.fKurzschluss Is Nothing OrElse clsInitStart.fKurzschluss.IsDisposed Then
-            clsInitStart.fKurzschluss = New frmKurzschluss
+            clsInitStart.fKurzschluss = New frmKurzschluss With {.MdiParent = Me}
         End If
         clsInitStart.fKurzschluss.Show()
     End Sub
@@ -169,7 +169,7 @@ Public Class frmMain
         ' message instead of ending the program.
         Try
             If clsInitStart.fAbout Is Nothing OrElse clsInitStart.fAbout.IsDisposed Then
-                clsInitStart.fAbout = New frmAbout
+                clsInitStart.fAbout = New frmAbout With {.MdiParent = Me}
             End If
             clsInitStart.fAbout.Show()
         Catch ex As Exception
@@ -178,7 +178,7 @@ Public Class frmMain
     End Sub
     Private Sub MotorhochlaufVonDrehstrommotorenBeiNormalenUndErschwertenBedingungenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MotorhochlaufVonDrehstrommotorenBeiNormalenUndErschwertenBedingungenToolStripMenuItem.Click
         If clsInitStart.fMotor Is Nothing OrElse clsInitStart.fMotor.IsDisposed Then
-            clsInitStart.fMotor = New frmMotor
+            clsInitStart.fMotor = New frmMotor With {.MdiParent = Me}
         End If
         clsInitStart.fMotor.Show()
     End Sub
@@ -206,37 +206,37 @@ Public Class frmMain
     ''' </summary>
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         If clsInitStart.fKompensation Is Nothing OrElse clsInitStart.fKompensation.IsDisposed Then
-            clsInitStart.fKompensation = New frmKompensation
+            clsInitStart.fKompensation = New frmKompensation With {.MdiParent = Me}
         End If
         clsInitStart.fKompensation.Show()
     End Sub
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         If clsInitStart.fKabelbuendelung Is Nothing OrElse clsInitStart.fKabelbuendelung.IsDisposed Then
-            clsInitStart.fKabelbuendelung = New frmKabelbuendelung
+            clsInitStart.fKabelbuendelung = New frmKabelbuendelung With {.MdiParent = Me}
         End If
         clsInitStart.fKabelbuendelung.Show()
     End Sub
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         If clsInitStart.fMechKurz Is Nothing OrElse clsInitStart.fMechKurz.IsDisposed Then
-            clsInitStart.fMechKurz = New frmMechKurz
+            clsInitStart.fMechKurz = New frmMechKurz With {.MdiParent = Me}
         End If
         clsInitStart.fMechKurz.Show()
     End Sub
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
         If clsInitStart.fThermKurz Is Nothing OrElse clsInitStart.fThermKurz.IsDisposed Then
-            clsInitStart.fThermKurz = New frmThermKurz
+            clsInitStart.fThermKurz = New frmThermKurz With {.MdiParent = Me}
         End If
         clsInitStart.fThermKurz.Show()
     End Sub
     Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
         If clsInitStart.fKurzschluss Is Nothing OrElse clsInitStart.fKurzschluss.IsDisposed Then
-            clsInitStart.fKurzschluss = New frmKurzschluss
+            clsInitStart.fKurzschluss = New frmKurzschluss With {.MdiParent = Me}
         End If
         clsInitStart.fKurzschluss.Show()
     End Sub
     Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
         If clsInitStart.fMotor Is Nothing OrElse clsInitStart.fMotor.IsDisposed Then
-            clsInitStart.fMotor = New frmMotor
+            clsInitStart.fMotor = New frmMotor With {.MdiParent = Me}
         End If
         clsInitStart.fMotor.Show()
     End Sub

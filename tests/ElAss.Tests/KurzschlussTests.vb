@@ -18,6 +18,7 @@ Public Class KurzschlussTests
                 Assert.Contains("14.43 kA", Zeile(f.lstErgeb, "I""k:"))
                 Assert.True(f.btnOKTrafo.Enabled)
                 Klicke(f.btnOKTrafo)
+                Assert.Contains("SnT: 1.600 MVA", Zeile(f.lstErgeb, "SnT:"))
                 Assert.Contains("6.6061 mOhm", Zeile(f.lstErgeb, "XSum:"))
                 Assert.Contains("36.18 kA", Zeile(f.lstErgeb, "I""k:"))
                 Klicke(f.btnOKKabel)
@@ -57,7 +58,8 @@ Public Class KurzschlussTests
                 Assert.Equal("24.00", f.txtPk.Text)
                 f.txtPk.Text = "8"
                 Assert.Equal("0.50", f.cbour.Text)
-                Assert.Contains("12.500", f.cboSr.Items.Cast(Of String)())
+                Assert.Equal(13, f.cboSr.Items.Count)
+                Assert.Equal("12.500", f.cboSr.Items(12))
             End Sub)
     End Sub
 

@@ -35,9 +35,10 @@ Friend Module Ui
                               ' The forms read Kabel.txt and Trafo.txt from Application.StartupPath, which
                               ' under dotnet test is the test host's folder: the files are put there for
                               ' the test and taken away after it.
-                              Dim Dateien() As String = {"Kabel.txt", "Trafo.txt"}.Select(Function(n) IO.Path.Combine(Application.StartupPath, n)).
-                                  Where(Function(d) Not IO.File.Exists(d)).ToArray()
+                              Dim Dateien() As String = {}
                               Try
+                                  Dateien = {"Kabel.txt", "Trafo.txt"}.Select(Function(n) IO.Path.Combine(Application.StartupPath, n)).
+                                      Where(Function(d) Not IO.File.Exists(d)).ToArray()
                                   For Each d As String In Dateien
                                       IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, IO.Path.GetFileName(d)), d)
                                   Next
@@ -45,12 +46,16 @@ Friend Module Ui
                               Catch ex As Exception
                                   Fehler = ex
                               Finally
-                                  For Each f As Form In Hauptfenster.MdiChildren
-                                      f.Close()
-                                  Next
-                                  If clsInitStart.fPrint IsNot Nothing Then clsInitStart.fPrint.Close()
-                                  Application.DoEvents()
-                                  Array.ForEach(Dateien, AddressOf IO.File.Delete)
+                                  Try
+                                      For Each f As Form In Hauptfenster.MdiChildren
+                                          f.Close()
+                                      Next
+                                      If clsInitStart.fPrint IsNot Nothing Then clsInitStart.fPrint.Close()
+                                      Application.DoEvents()
+                                      Array.ForEach(Dateien, AddressOf IO.File.Delete)
+                                  Catch ex As Exception
+                                      If Fehler Is Nothing Then Fehler = ex
+                                  End Try
                                   Fertig.Set()
                               End Try
                           End Sub)
@@ -93,27 +98,22 @@ Friend Module Ui
         Return Function() Titel
     End Function
 
-    ''' <summary>
-    ''' Clicks Knopf and answers the open or save dialog that it shows with Pfad. Mono's dialog at
-    ''' times closes at once without an answer, so the click is repeated until the dialog took it.
-    ''' </summary>
+    ''' <summary>Clicks Knopf and answers the open or save dialog that it shows with Pfad.</summary>
     Friend Sub DateiWaehlen(ByVal Knopf As ToolStripButton, ByVal Dialog As FileDialog, ByVal Pfad As String)
         Dim Feld = Function(Name As String) GetType(FileDialog).GetField(Name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Dialog)
         Dim Fenster As Form = Feld("form")
         Dim Ticks As Integer = 0
         Using t As New System.Windows.Forms.Timer With {.Interval = 50}
+            ' The dialog fills in its own name after it shows: Pfad is entered once it has stood open
+            ' for a few ticks.
             AddHandler t.Tick, Sub()
                                    Ticks = If(Fenster.Visible, Ticks + 1, 0)
                                    If Ticks < 3 Then Exit Sub
-                                   Ticks = 0
                                    CType(Feld("fileNameComboBox"), ComboBox).Text = Pfad
                                    CType(Feld("openSaveButton"), Button).PerformClick()
                                End Sub
             t.Start()
-            For Versuch As Integer = 1 To 3
-                Knopf.PerformClick()
-                If Dialog.FileName = Pfad Then Exit For
-            Next
+            Knopf.PerformClick()
         End Using
     End Sub
 
