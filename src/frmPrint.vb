@@ -39,6 +39,9 @@ Public Class frmPrint
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         Try
+            ' Mono's PrintPreviewControl leaves its preview controller on PrintDocument1, which would
+            ' render the pages into the preview again instead of sending them to the printer.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
             PrintDocument1.Print()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
