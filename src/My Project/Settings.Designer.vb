@@ -67,7 +67,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("637")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("1050")> _
         Public Property frmMainWidth() As Integer
             Get
                 Return CType(Me("frmMainWidth"), Integer)
@@ -78,7 +78,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("521")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("700")> _
         Public Property frmMainHight() As Integer
             Get
                 Return CType(Me("frmMainHight"), Integer)

@@ -45,6 +45,24 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub ErsterStart_JedesBerechnungsfensterLiegtGanzImMdiBereich()
+        Run(Sub()
+                Hauptfenster().Close()
+                Global.ElAss.My.MySettings.Default.Reset()
+                Dim f As frmMain = Hauptfenster()
+                Dim Bereich As MdiClient = f.Controls.OfType(Of MdiClient)().First()
+                For Each Knopf As ToolStripButton In {f.ToolStripButton3, f.ToolStripButton4, f.ToolStripButton5,
+                                                      f.ToolStripButton6, f.ToolStripButton7, f.ToolStripButton8}
+                    Knopf.PerformClick()
+                    Dim Kind As Form = f.MdiChildren.Single()
+                    Assert.True(Bereich.ClientRectangle.Contains(Kind.Bounds), Kind.Name & " " & Kind.Bounds.ToString)
+                    Kind.Close()
+                    Application.DoEvents()
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Registrierung_FalschesOderLeeresKennwort_WirdAbgelehntUndNichtGespeichert()
         OhneSchluessel(Sub()
                            Run(Sub()
