@@ -917,11 +917,11 @@ Public Class frmKurzschluss
                 clsPrint.str2 = clsPrint.str2 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf3 definieren
-            For Index = 36 To 72
+            For Index = 36 To 71
                 clsPrint.str3 = clsPrint.str3 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf4 definieren
-            For Index = 73 To Zeilenanzahl
+            For Index = 72 To Zeilenanzahl
                 clsPrint.str4 = clsPrint.str4 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             clsPrint.pubbytDruckSeiten = 3
@@ -933,15 +933,15 @@ Public Class frmKurzschluss
                 clsPrint.str2 = clsPrint.str2 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf3 definieren
-            For Index = 36 To 72
+            For Index = 36 To 71
                 clsPrint.str3 = clsPrint.str3 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf4 definieren
-            For Index = 73 To 109
+            For Index = 72 To 107
                 clsPrint.str4 = clsPrint.str4 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf5 definieren
-            For Index = 110 To Zeilenanzahl
+            For Index = 108 To Zeilenanzahl
                 clsPrint.str5 = clsPrint.str5 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             clsPrint.pubbytDruckSeiten = 4
@@ -953,19 +953,19 @@ Public Class frmKurzschluss
                 clsPrint.str2 = clsPrint.str2 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf3 definieren
-            For Index = 36 To 72
+            For Index = 36 To 71
                 clsPrint.str3 = clsPrint.str3 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf4 definieren
-            For Index = 73 To 109
+            For Index = 72 To 107
                 clsPrint.str4 = clsPrint.str4 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf5 definieren
-            For Index = 110 To 146
+            For Index = 108 To 143
                 clsPrint.str5 = clsPrint.str5 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf 6 definieren
-            For Index = 147 To Zeilenanzahl
+            For Index = 144 To Zeilenanzahl
                 clsPrint.str6 = clsPrint.str6 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             clsPrint.pubbytDruckSeiten = 5
@@ -977,23 +977,23 @@ Public Class frmKurzschluss
                 clsPrint.str2 = clsPrint.str2 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf3 definieren
-            For Index = 36 To 72
+            For Index = 36 To 71
                 clsPrint.str3 = clsPrint.str3 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf4 definieren
-            For Index = 73 To 109
+            For Index = 72 To 107
                 clsPrint.str4 = clsPrint.str4 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf5 definieren
-            For Index = 110 To 146
+            For Index = 108 To 143
                 clsPrint.str5 = clsPrint.str5 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf 6 definieren
-            For Index = 147 To 183
+            For Index = 144 To 179
                 clsPrint.str6 = clsPrint.str6 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             'Kopf 7 definieren
-            For Index = 184 To Zeilenanzahl
+            For Index = 180 To Zeilenanzahl
                 clsPrint.str7 = clsPrint.str7 & Me.lstErgeb.Items(Index) & vbCrLf
             Next
             clsPrint.pubbytDruckSeiten = 6

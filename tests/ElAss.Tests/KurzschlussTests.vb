@@ -93,4 +93,25 @@ Public Class KurzschlussTests
                 Assert.Contains(Zeilen(36), fPrint.Seitentext(2))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Drucken_LangeListe_JedeSeiteNimmt36Zeilen()
+        Run(Sub()
+                Dim f As frmKurzschluss = Oeffnen()
+                Klicke(f.btnOKNetz)
+                ' A grid feed adds 16 lines, a transformer 20, a cable 16, a generator 13: on the way to
+                ' six pages the list holds 109, 145 and 181 lines.
+                For Each Knopf As Button In {f.btnOKTrafo, f.btnOKTrafo, f.btnOKTrafo, f.btnOKTrafo, f.btnOKGeno,
+                                            f.btnOKTrafo, f.btnOKKabel, f.btnOKTrafo, f.btnOKKabel}
+                    Klicke(Knopf)
+                    Dim Zeilen = f.lstErgeb.Items.Cast(Of String)()
+                    Assert.Equal(CInt(Math.Ceiling(Zeilen.Count / 36)), CInt(clsPrint.pubbytDruckSeiten))
+                    Dim Seiten() As String = {clsPrint.str2, clsPrint.str3, clsPrint.str4, clsPrint.str5, clsPrint.str6, clsPrint.str7}
+                    For s As Integer = 0 To 5
+                        Assert.Equal(String.Concat(Zeilen.Skip(36 * s).Take(36).Select(Function(z) z & vbCrLf)), If(Seiten(s), ""))
+                    Next
+                Next
+                Assert.Equal(181, f.lstErgeb.Items.Count)
+            End Sub)
+    End Sub
 End Class
