@@ -429,9 +429,10 @@ Public Class frmKurzschluss
         UnQ = cNIC.NumInputCheck(cboUnQ.Text, "0.23", "380")
         Tk = cNIC.NumInputCheck(cboTk.Text, "0.1", "3")
         c = cNIC.NumInputCheck(cbocNetz.Text, "1", "1.1")
+        SkQ = cNIC.NumInputCheck(cboSkQ.Text, "1", "100000")
 
         'Berechnungen
-        XSum = UnQ * UnQ * c * 0.995 * 1000 / CDbl(cboSkQ.Text)
+        XSum = UnQ * UnQ * c * 0.995 * 1000 / SkQ
         RSum = XSum * 0.1
         'Ergebnisse in ListBox
         With lstErgeb.Items

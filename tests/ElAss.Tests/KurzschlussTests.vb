@@ -33,13 +33,16 @@ Public Class KurzschlussTests
     End Sub
 
     <Fact>
-    Public Sub Trafo_OhneUR_RechnetInMilliOhm()
+    Public Sub LeereFelder_TrafoOhneURInMilliOhm_NetzMitUntergrenzeDerKurzschlussleistung()
         Run(Sub()
                 Dim f As frmKurzschluss = Oeffnen()
                 Klicke(f.btnOKNetz)
                 f.cbour.Text = ""
                 Klicke(f.btnOKTrafo)
                 Assert.Contains("6.6705 mOhm", Zeile(f.lstErgeb, "XSum:"))
+                f.cboSkQ.Text = ""
+                Klicke(f.btnOKNetz)
+                Assert.Contains("109,450.0000 mOhm", Zeile(f.lstErgeb, "XSum:"))
             End Sub)
     End Sub
 
