@@ -142,7 +142,7 @@ Public Class frmKabelbuendelung
     Private Sub Kabeldatei_einlesen(ByVal KabelDatei As String)
         If File.Exists(Application.StartupPath + "\" + KabelDatei) = True Then
 
-            Dim fs As FileStream = New FileStream(Application.StartupPath + "\" + KabelDatei, FileMode.Open)
+            Dim fs As FileStream = New FileStream(Application.StartupPath + "\" + KabelDatei, FileMode.Open, FileAccess.Read)
             Dim sr As StreamReader = New StreamReader(fs)
             Dim i As Integer
             cboKabel.Items.Clear()

@@ -469,7 +469,7 @@ Public Class frmKurzschluss
 
     Private Sub TrafoDatei_einlesen(ByVal TrafoDatei As String)
         If System.IO.File.Exists(Application.StartupPath & "\" & TrafoDatei) Then
-            Dim myStream As New System.IO.FileStream(Application.StartupPath & "\" & TrafoDatei, System.IO.FileMode.Open)
+            Dim myStream As New System.IO.FileStream(Application.StartupPath & "\" & TrafoDatei, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             With New System.IO.StreamReader(myStream)
                 cboTrafo.Items.Clear()
                 Dim stri As Integer
@@ -654,7 +654,7 @@ Public Class frmKurzschluss
 
     Private Sub KabelDatei_einlesen(ByVal KabelDatei As String)
         If System.IO.File.Exists(Application.StartupPath & "\" & KabelDatei) Then
-            Dim myStream As New System.IO.FileStream(Application.StartupPath & "\" & KabelDatei, System.IO.FileMode.Open)
+            Dim myStream As New System.IO.FileStream(Application.StartupPath & "\" & KabelDatei, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             With New System.IO.StreamReader(myStream)
                 cboKabel.Items.Clear()
                 Dim stri As Integer

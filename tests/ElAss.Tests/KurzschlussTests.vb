@@ -98,6 +98,25 @@ Public Class KurzschlussTests
     End Sub
 
     <Fact>
+    Public Sub Stammdaten_DateienNurZumLesenOffen_ListenWerdenGefuellt()
+        Run(Sub()
+                ' Root may write to a read-only file; a reader that lets others only read stands in for it.
+                Dim Leser() As FileStream = {"Kabel.txt", "Trafo.txt"}.Select(Function(n) New FileStream(Path.Combine(Application.StartupPath, n), FileMode.Open, FileAccess.Read, FileShare.Read)).ToArray()
+                Try
+                    Dim f As frmKurzschluss = Oeffnen()
+                    Assert.Equal(10, f.cboTrafo.Items.Count)
+                    Assert.Equal(184, f.cboKabel.Items.Count)
+                    f.Close()
+                    Application.DoEvents()
+                    Hauptfenster().ToolStripButton4.PerformClick()
+                    Assert.Equal(184, clsInitStart.fKabelbuendelung.cboKabel.Items.Count)
+                Finally
+                    Array.ForEach(Leser, Sub(l) l.Dispose())
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Drucken_LangeListe_JedeSeiteNimmt36Zeilen()
         Run(Sub()
                 Dim f As frmKurzschluss = Oeffnen()
