@@ -24,14 +24,16 @@ Public Class frmMain
         Me.Height = My.Settings.frmMainHight
     End Sub
     ''' <summary>
-    ''' Stores the bounds the window has at the moment of closing, which Load restores on the next
-    ''' start.
+    ''' Stores the window's normal bounds, which Load restores on the next start; a minimized or
+    ''' maximized window keeps them in RestoreBounds.
     ''' </summary>
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Settings.frmMainLeft = Me.Left
-        My.Settings.frmMainTop = Me.Top
-        My.Settings.frmMainWidth = Me.Width
-        My.Settings.frmMainHight = Me.Height
+        With If(Me.WindowState = FormWindowState.Normal, Me.Bounds, Me.RestoreBounds)
+            My.Settings.frmMainLeft = .Left
+            My.Settings.frmMainTop = .Top
+            My.Settings.frmMainWidth = .Width
+            My.Settings.frmMainHight = .Height
+        End With
     End Sub
     ''' <summary>
     ''' Both branches set the label and clsPrint.registriert together, so the two always agree after
