@@ -124,7 +124,7 @@ Public Class frmKabelbuendelung
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         If System.IO.File.Exists(Application.StartupPath + "\" + "ElAssKabelbündelung.chm") Then
-            Help.ShowHelp(Me, "ElAssKabelbündelung.chm")
+            Help.ShowHelp(Me, Application.StartupPath + "\" + "ElAssKabelbündelung.chm")
         Else
             MessageBox.Show("Die Hilfedatei (ElAssKabelbündelung.chm) konnte " + vbNewLine + _
                             "im Anwenderverzeichnis nicht gefunden werden!", _

@@ -334,7 +334,7 @@ Public Class frmKurzschluss
     Private Sub ToolStripButton5_Click(ByVal sender As Object, _
         ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         If IO.File.Exists(Application.StartupPath & "\ElAssKurzschluss.chm") Then
-            Help.ShowHelp(Me, "ElAssKurzschluss.chm")
+            Help.ShowHelp(Me, Application.StartupPath & "\ElAssKurzschluss.chm")
         Else
             MessageBox.Show("Die Hilfedatei (ElAssKurzschluss.chm) konnte " _
                    & vbCrLf & "im Anwenderverzeichnis nicht gefunden werden!", "Hinweis ...", _
