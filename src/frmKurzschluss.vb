@@ -113,9 +113,6 @@ Public Class frmKurzschluss
         '-------------------------------
         'Frame 2 - Transformator
         '-------------------------------
-        'Typ
-        'Stammdaten
-        TrafoDatei_einlesen("Trafo.txt")
         'Spannung - UnOS [kV] - Oberspannungsseite
         Dim q As Integer
         With cboUnOS
@@ -172,6 +169,9 @@ Public Class frmKurzschluss
             .Items.Add("1.1")
             .SelectedIndex = 1
         End With
+        'Typ
+        'Stammdaten
+        TrafoDatei_einlesen("Trafo.txt")
         
         '-------------------------------
         'Frame 3 - Kabel
@@ -478,9 +478,8 @@ Public Class frmKurzschluss
                     stri += 1
                 Loop
                 .Close()
-                ' The type file needs at least 8 lines. Selecting this line writes SnT, uR and uk,
-                ' but the list setup in the Load handler then sets those combos to its own default
-                ' indices.
+                ' The type file needs at least 8 lines. Selecting this line writes its SnT, uR and uk
+                ' over the default indices that the Load handler has set before.
                 cboTrafo.SelectedIndex = 7
             End With
         Else

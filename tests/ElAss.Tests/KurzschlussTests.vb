@@ -18,7 +18,7 @@ Public Class KurzschlussTests
                 Assert.Contains("14.43 kA", Zeile(f.lstErgeb, "I""k:"))
                 Assert.True(f.btnOKTrafo.Enabled)
                 Klicke(f.btnOKTrafo)
-                Assert.Contains("SnT: 1.600 MVA", Zeile(f.lstErgeb, "SnT:"))
+                Assert.Contains("SnT: 1.6 MVA", Zeile(f.lstErgeb, "SnT:"))
                 Assert.Contains("6.6061 mOhm", Zeile(f.lstErgeb, "XSum:"))
                 Assert.Contains("36.18 kA", Zeile(f.lstErgeb, "I""k:"))
                 Klicke(f.btnOKKabel)
