@@ -506,7 +506,7 @@ Public Class frmKurzschluss
         TrafoNennstromUS()
 
     End Sub
-    Private Sub cboSr_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSr.SelectedIndexChanged
+    Private Sub cboSr_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSr.SelectedIndexChanged, cboSr.TextChanged
         'Property zuweisen:
         With Trafo
             .Scheinleistung = cNIC.NumInputCheck(cboSr.Text, "0.05", "100")

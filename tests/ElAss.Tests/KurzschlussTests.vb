@@ -63,6 +63,10 @@ Public Class KurzschlussTests
                 Assert.Equal("0.50", f.cbour.Text)
                 Assert.Equal(13, f.cboSr.Items.Count)
                 Assert.Equal("12.500", f.cboSr.Items(12))
+                f.cboTrafo.SelectedIndex = 8
+                Assert.Equal("2", f.cboSr.Text)
+                Assert.Equal("2,886.75 A", f.lblIn.Text)
+                Assert.Equal("20.00", f.txtPk.Text)
             End Sub)
     End Sub
 
