@@ -4,7 +4,7 @@ Public Class CNetz
 
     Public Property Spannung() As String
         Get
-            Return FormatNumber(CStr(U), 2)
+            Return FormatNumber(U, 2)
         End Get
         Set(ByVal Wert As String)
             If Not Wert = "" Then
@@ -23,7 +23,7 @@ Public Class CNetz
 
     Public Property Leistung() As String
         Get
-            Return FormatNumber(CStr(S), 2)
+            Return FormatNumber(S, 2)
         End Get
         Set(ByVal Wert As String)
             If Not Wert = "" Then
@@ -41,7 +41,7 @@ Public Class CNetz
 
     Public Property Strom() As String
         Get
-            Return FormatNumber(CStr(I), 2)
+            Return FormatNumber(I, 2)
         End Get
         Set(ByVal Wert As String)
             If Not Wert = "" Then

@@ -4,7 +4,7 @@ Public Class CTrafo
 
     Public Property Spannungsfall() As String
         Get
-            Return FormatNumber(CStr(uR), 2)
+            Return FormatNumber(uR, 2)
         End Get
         Set(ByVal Wert As String)
             If Not Wert = "" Then
@@ -22,7 +22,7 @@ Public Class CTrafo
 
     Public Property Kurzschlussverluste() As String
         Get
-            Return FormatNumber(CStr(Pk), 2)
+            Return FormatNumber(Pk, 2)
         End Get
         Set(ByVal Wert As String)
             If Not Wert = "" Then
@@ -40,7 +40,7 @@ Public Class CTrafo
 
     Public Property Scheinleistung() As String
         Get
-            Return FormatNumber(CStr(SnT), 2)
+            Return FormatNumber(SnT, 2)
         End Get
         Set(ByVal Wert As String)
             If Not Wert = "" Then
