@@ -144,12 +144,9 @@ Public Class frmKabelbuendelung
 
             Dim fs As FileStream = New FileStream(Application.StartupPath + "\" + KabelDatei, FileMode.Open, FileAccess.Read)
             Dim sr As StreamReader = New StreamReader(fs)
-            Dim i As Integer
             cboKabel.Items.Clear()
             While sr.Peek <> -1
                 cboKabel.Items.Add(sr.ReadLine())
-
-                i = i + 1
             End While
 
             sr.Close()

@@ -263,7 +263,6 @@ Public Class frmKurzschluss
                 .Filter = "Dateien (*.dat)|*.dat|Alle Dateien (*.*)|*.*"
                 Dim myStream As System.IO.Stream
                 Dim myStreamReader As System.IO.StreamReader
-                Dim stri As Integer
                 If .ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     myStream = Me.OpenFileDialog1.OpenFile()
                     If (Not (myStream Is Nothing)) Then
@@ -271,7 +270,6 @@ Public Class frmKurzschluss
                         lstErgeb.Items.Clear()
                         Do While myStreamReader.Peek <> -1
                             lstErgeb.Items.Add(myStreamReader.ReadLine())
-                            stri = stri + 1
                         Loop
                         myStream.Close()
                     End If
@@ -292,7 +290,7 @@ Public Class frmKurzschluss
                 .Filter = "Dateien (*.dat)|*.dat|Alle Dateien (*.*)|*.*"
                 Dim myStream As System.IO.Stream
                 Dim myStreamWriter As System.IO.StreamWriter
-                Dim strI As Integer
+                Dim Index As Integer
                 If .ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     myStream = Me.SaveFileDialog1.OpenFile()
                     If (Not (myStream Is Nothing)) Then
@@ -300,8 +298,8 @@ Public Class frmKurzschluss
                         ' An empty list still leaves an empty file, because the stream has already
                         ' been opened.
                         If (lstErgeb.Items.Count > 0) Then
-                            For strI = 0 To lstErgeb.Items.Count - 1
-                                myStreamWriter.WriteLine(lstErgeb.Items.Item(strI))
+                            For Index = 0 To lstErgeb.Items.Count - 1
+                                myStreamWriter.WriteLine(lstErgeb.Items.Item(Index))
                             Next
                             myStreamWriter.Flush()
                         End If
@@ -472,10 +470,8 @@ Public Class frmKurzschluss
             Dim myStream As New System.IO.FileStream(Application.StartupPath & "\" & TrafoDatei, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             With New System.IO.StreamReader(myStream)
                 cboTrafo.Items.Clear()
-                Dim stri As Integer
                 Do While .Peek <> -1
                     cboTrafo.Items.Add(.ReadLine())
-                    stri += 1
                 Loop
                 .Close()
                 ' The type file needs at least 8 lines. Selecting this line writes its SnT, uR and uk
@@ -656,10 +652,8 @@ Public Class frmKurzschluss
             Dim myStream As New System.IO.FileStream(Application.StartupPath & "\" & KabelDatei, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             With New System.IO.StreamReader(myStream)
                 cboKabel.Items.Clear()
-                Dim stri As Integer
                 Do While .Peek <> -1
                     cboKabel.Items.Add(.ReadLine())
-                    stri += 1
                 Loop
                 .Close()
                 cboKabel.SelectedIndex = 24
