@@ -179,13 +179,12 @@ Public Class frmKabelbuendelung
     End Sub
 
     Private Sub cboKabel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboKabel.SelectedIndexChanged
-        Dim s As String = cboKabel.Text
-        Dim s1() As String = Split(s, Delimiter:=";")
+        Dim feldstring() As String = Split(cboKabel.Text, Delimiter:=";")
 
         ' Each cable line needs at least six ';'-separated fields: field 0 is the name and field 5
         ' is the outer diameter in mm. A shorter or blank line throws here.
-        txtKabel.Text = Trim(s1(0))
-        txtd.Text = Trim(s1(5))
+        txtKabel.Text = Trim(feldstring(0))
+        txtd.Text = Trim(feldstring(5))
 
     End Sub
 

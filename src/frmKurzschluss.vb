@@ -560,13 +560,11 @@ Public Class frmKurzschluss
     End Sub
     'Traforeihe auswählen
     Private Sub cboTrafo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTrafo.SelectedIndexChanged
-        Dim pstring As String
         Dim feldstring() As String
 
-        pstring = cboTrafo.Text
         ' Each line in the type file has the form name;SnT;uR;uk. A line with fewer than 4 fields
         ' throws on the index access.
-        feldstring = Split(pstring, ";")
+        feldstring = Split(cboTrafo.Text, ";")
         cboSr.Text = Trim(feldstring(1))
         cbour.Text = Trim(feldstring(2))
         cbouk.Text = Trim(feldstring(3))
@@ -615,10 +613,8 @@ Public Class frmKurzschluss
             X1 = UBem ^ 2 * Math.Sqrt(uk ^ 2 - uR ^ 2) * 1000 / (SnT * 100)
             R1 = UBem ^ 2 * uR * 1000 / (SnT * 100)
         End If
-        Dim pstring As String
         Dim feldstring() As String
-        pstring = cboTrafo.Text
-        feldstring = Split(pstring, ";")
+        feldstring = Split(cboTrafo.Text, ";")
         'Ergebnisse in ListBox
         With lstErgeb.Items
             .Add("Bezeichnung: " & txtBezTrafo.Text)
@@ -666,11 +662,9 @@ Public Class frmKurzschluss
     End Sub
     Private Sub cboKabel_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboKabel.SelectedIndexChanged
 
-        Dim pstring As String
         Dim feldstring() As String
 
-        pstring = cboKabel.Text
-        feldstring = Split(pstring, ";")
+        feldstring = Split(cboKabel.Text, ";")
         txtXL.Text = Trim(feldstring(1))
         txtRL.Text = Trim(feldstring(2))
 
@@ -709,10 +703,8 @@ Public Class frmKurzschluss
             R1 = 0
 
             'Ergebnisse in ListBox
-            Dim pstring As String
             Dim feldstring() As String
-            pstring = cboKabel.Text
-            feldstring = Split(pstring, ";")
+            feldstring = Split(cboKabel.Text, ";")
             With lstErgeb.Items
                 .Add("Bezeichnung: " & txtBezKabel.Text)
                 .Add("Typ:         " & Trim(feldstring(0)))
