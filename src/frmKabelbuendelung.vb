@@ -237,7 +237,7 @@ Public Class frmKabelbuendelung
             lblnL.Text = FormatNumber(nL, 0)
         End If
 
-        Berechnen_1()
+        Berechnen_Bandlaenge()
     End Sub
 
     Private Sub chkMenge_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMenge.CheckedChanged
@@ -249,7 +249,7 @@ Public Class frmKabelbuendelung
     End Sub
 
     Private Sub txtLaenge_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtLaenge.KeyUp
-        Berechnen_1()
+        Berechnen_Bandlaenge()
     End Sub
 
     Private Sub Berechnen()
@@ -302,7 +302,7 @@ Public Class frmKabelbuendelung
 
             ToolStripButton3.Visible = True : ToolStripButton4.Visible = True
 
-            Berechnen_1()
+            Berechnen_Bandlaenge()
 
         Catch ex As Exception
             ' Any failure returns to the input tab without a message.
@@ -311,7 +311,7 @@ Public Class frmKabelbuendelung
         End Try
     End Sub
 
-    Private Sub Berechnen_1()
+    Private Sub Berechnen_Bandlaenge()
         Try
             Dim lges As Double
             ' The factor is 3 for the two three-phase layouts and 2 for optArt2.
@@ -369,17 +369,17 @@ Public Class frmKabelbuendelung
                "Anzahl der Lagen     :" + vbNewLine + _
                "Kabellänge           :" + vbNewLine + _
                "Menge                :"
-        Dim Text As String = ""
-        If optArt0.Checked = True Then Text = "3-pol. Kurzschluss red. Kraftwirkung"
-        If optArt1.Checked = True Then Text = "2-pol. Kurzschluss max. Kraftwirkung"
-        If optArt2.Checked = True Then Text = "2-pol. Kurzschluss max. Kraftw. 1-Ph.-Wechselstrom"
+        Dim Verlegeart As String = ""
+        If optArt0.Checked = True Then Verlegeart = "3-pol. Kurzschluss red. Kraftwirkung"
+        If optArt1.Checked = True Then Verlegeart = "2-pol. Kurzschluss max. Kraftwirkung"
+        If optArt2.Checked = True Then Verlegeart = "2-pol. Kurzschluss max. Kraftw. 1-Ph.-Wechselstrom"
 
         str3 = txtProjekt.Text + vbNewLine + _
                FormatNumber(ip, 2) + " kA" + vbNewLine + _
                cboBand.Text + vbNewLine + _
                txtKabel.Text + vbNewLine + _
                txtd.Text + " mm" + vbNewLine + _
-               Text + vbNewLine + _
+               Verlegeart + vbNewLine + _
                lbllz.Text + vbNewLine + _
                lblnLmax.Text + vbNewLine + _
                lbllB.Text + vbNewLine + _
