@@ -61,14 +61,14 @@ Public Class frmMain
 
             ToolStrip1.Visible = True
 
-            SymbolleisteToolStripMenuItem.Enabled = (True)
-            HilfeToolStripMenuItem.Enabled = (True)
-            KompensationInDrehstromsystemenToolStripMenuItem.Enabled = (True)
-            KurzschlussfesteBündelungVonXLPEIsoliertenEinleitermittelspannungskabelnToolStripMenuItem.Enabled = (True)
-            MechanischeKurzschlussfestigkeitNachVDE0103ToolStripMenuItem.Enabled = (True)
-            ThermischeKurzschlussfestigkeitNachVDE0103ToolStripMenuItem.Enabled = (True)
-            KurzschlussInStrahlennetzenToolStripMenuItem.Enabled = (True)
-            MotorhochlaufVonDrehstrommotorenBeiNormalenUndErschwertenBedingungenToolStripMenuItem.Enabled = (True)
+            SymbolleisteToolStripMenuItem.Enabled = True
+            HilfeToolStripMenuItem.Enabled = True
+            KompensationInDrehstromsystemenToolStripMenuItem.Enabled = True
+            KurzschlussfesteBündelungVonXLPEIsoliertenEinleitermittelspannungskabelnToolStripMenuItem.Enabled = True
+            MechanischeKurzschlussfestigkeitNachVDE0103ToolStripMenuItem.Enabled = True
+            ThermischeKurzschlussfestigkeitNachVDE0103ToolStripMenuItem.Enabled = True
+            KurzschlussInStrahlennetzenToolStripMenuItem.Enabled = True
+            MotorhochlaufVonDrehstrommotorenBeiNormalenUndErschwertenBedingungenToolStripMenuItem.Enabled = True
         Else
 
             ' The toolbar is hidden here whatever the Symbolleiste check mark says, and it is
@@ -76,14 +76,14 @@ Public Class frmMain
             ToolStrip1.Visible = False
 
 
-            SymbolleisteToolStripMenuItem.Enabled = (False)
-            HilfeToolStripMenuItem.Enabled = (False)
-            KompensationInDrehstromsystemenToolStripMenuItem.Enabled = (False)
-            KurzschlussfesteBündelungVonXLPEIsoliertenEinleitermittelspannungskabelnToolStripMenuItem.Enabled = (False)
-            MechanischeKurzschlussfestigkeitNachVDE0103ToolStripMenuItem.Enabled = (False)
-            ThermischeKurzschlussfestigkeitNachVDE0103ToolStripMenuItem.Enabled = (False)
-            KurzschlussInStrahlennetzenToolStripMenuItem.Enabled = (False)
-            MotorhochlaufVonDrehstrommotorenBeiNormalenUndErschwertenBedingungenToolStripMenuItem.Enabled = (False)
+            SymbolleisteToolStripMenuItem.Enabled = False
+            HilfeToolStripMenuItem.Enabled = False
+            KompensationInDrehstromsystemenToolStripMenuItem.Enabled = False
+            KurzschlussfesteBündelungVonXLPEIsoliertenEinleitermittelspannungskabelnToolStripMenuItem.Enabled = False
+            MechanischeKurzschlussfestigkeitNachVDE0103ToolStripMenuItem.Enabled = False
+            ThermischeKurzschlussfestigkeitNachVDE0103ToolStripMenuItem.Enabled = False
+            KurzschlussInStrahlennetzenToolStripMenuItem.Enabled = False
+            MotorhochlaufVonDrehstrommotorenBeiNormalenUndErschwertenBedingungenToolStripMenuItem.Enabled = False
         End If
     End Sub
     ''' <summary>
